@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Host=localhost;Database=escola;Username=postgres;Password=postgres")> _
+        Public ReadOnly Property StringConexao() As String
+            Get
+                Return CType(Me("StringConexao"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
