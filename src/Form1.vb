@@ -17,8 +17,8 @@ Public Class Form1
 
         ' Carrega os DataGridViews
         DataGridView1.DataSource = dsBusca.Tables(0)
-        ' The table indexes rely on the results arriving in the order of the statements in strSQL.
-        ' Reordering the SELECTs swaps which grid shows students and which shows cities.
+        ' Os índices das tabelas seguem a ordem dos Select no strSQL:
+        ' trocar a ordem troca os dados de Alunos e Cidades entre os grids
         DataGridView2.DataSource = dsBusca.Tables(1)
 
     End Sub
@@ -38,7 +38,7 @@ Public Class Form1
 
         Dim totalAtualizado = AcessoDAL.getAtualizaDados(strSQL)
 
-        ' Reload both grids after the batch, so they show the rows as they are after the updates.
+        ' Recarrega os grids para mostrar os dados já atualizados
         SelecionaDados()
     End Sub
 End Class
