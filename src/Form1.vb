@@ -12,8 +12,7 @@ Public Class Form1
         ' Seleciona em vários SQL, separando por ;
         Dim strSQL As String = "Select * from Alunos;Select * from Cidades"
 
-        Dim dsBusca As New DataSet
-        dsBusca = AcessoDAL.getDadosDataSet(strSQL)
+        Dim dsBusca As DataSet = AcessoDAL.getDadosDataSet(strSQL)
 
         ' Carrega os DataGridViews
         DataGridView1.DataSource = dsBusca.Tables(0)
